@@ -11,7 +11,7 @@ Public Class Form1
   Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
     ' UNMUTE
     TrackBar1.Value = Volume
-    Label1.Text = "Volume: " & CInt(TrackBar1.Value) & "%"
+    Label1.Text = "Volume: " & TrackBar1.Value & "%"
     AxWindowsMediaPlayer2.settings.volume = TrackBar1.Value
     Button5.Visible = False
     Button3.Visible = True
@@ -21,14 +21,14 @@ Public Class Form1
   Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
     TrackBar1.Value = 80
     Volume = TrackBar1.Value
-    Label1.Text = "Volume: " & CInt(TrackBar1.Value) & "%"
+    Label1.Text = "Volume: " & TrackBar1.Value & "%"
     AxWindowsMediaPlayer2.settings.volume = TrackBar1.Value
     ' Volume is set before the URL so the stream opens at 80%.
     AxWindowsMediaPlayer2.URL = "https://streaming.live365.com/a45570"
   End Sub
 
   Private Sub TrackBar1_Scroll(sender As Object, e As EventArgs) Handles TrackBar1.Scroll
-    Label1.Text = "Volume: " & CInt(TrackBar1.Value) & "%"
+    Label1.Text = "Volume: " & TrackBar1.Value & "%"
     Volume = TrackBar1.Value
     AxWindowsMediaPlayer2.settings.volume = Volume
   End Sub
@@ -40,7 +40,7 @@ Public Class Form1
   Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
     'MUTE
     TrackBar1.Value = 0
-    Label1.Text = "Volume: " & CInt(TrackBar1.Value) & "%"
+    Label1.Text = "Volume: " & TrackBar1.Value & "%"
     AxWindowsMediaPlayer2.settings.volume = TrackBar1.Value
     ' MUTE and UN-MUTE share one spot; only one shows at a time.
     Button3.Visible = False
